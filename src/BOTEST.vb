@@ -56,6 +56,7 @@ Partial Public Class BOTEST
             Try
                 MyBase.FillDataTable(Cmd)
             Catch
+                Throw
             End Try
         End Sub
 

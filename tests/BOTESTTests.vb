@@ -14,13 +14,13 @@ Public Class BOTESTTests
     End Sub
 
     <Fact>
-    Public Sub FillAllRecordsOnADatabaseErrorThrowsNothingAndHoldsNoRows()
+    Public Sub FillAllRecordsOnADatabaseErrorThrowsAndHoldsNoRows()
         Customers.Reset("Acme Tools")
         Using BO As New test.BOTEST()
             BO.FillAllRecords()
             Customers.Execute("ALTER TABLE Customers RENAME TO Customers_Away")
             Try
-                BO.FillAllRecords()
+                Assert.ThrowsAny(Of DbException)(Sub() BO.FillAllRecords())
             Finally
                 Customers.Execute("ALTER TABLE Customers_Away RENAME TO Customers")
             End Try
